@@ -96,7 +96,7 @@ Public Class Form1
 	''' Shows frame intFrame, then advances it.
 	''' </summary>
 	Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-		On Error Resume Next
+		On Error GoTo 20
 
 		Button1.Text = "FRAME " & Str(intFrame)
 		If opened Then
@@ -129,7 +129,7 @@ Public Class Form1
 
 
 	Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-
+		On Error Resume Next
 
 		PictureBox2.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
 
